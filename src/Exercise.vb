@@ -12,13 +12,6 @@ Public Class Exercise
 
     Private Question, Answer, Score As Integer
 
-    ''' <summary>Tables 1 and 2 and RandomNum name their seconds label Label13.</summary>
-    Friend ReadOnly Property Label13() As Label
-        Get
-            Return Label9
-        End Get
-    End Property
-
     Private Sub Exercise_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Text = Me.GetType().Name
         NextQuestion()

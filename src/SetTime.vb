@@ -25,16 +25,15 @@ Public Class SetTime
             Four.Label11.Visible = False
             Me.Close()
         End If
-        ' Tables 1 and 2 and the random form keep their timer in Label13, not Label9.
         If Label1.Text = "1" Then
             One.Show()
-            One.Label13.Visible = False
+            One.Label9.Visible = False
             One.Label11.Visible = False
             Me.Close()
         End If
         If Label1.Text = "2" Then
             Two.Show()
-            Two.Label13.Visible = False
+            Two.Label9.Visible = False
             Two.Label11.Visible = False
             Me.Close()
         End If
@@ -94,7 +93,7 @@ Public Class SetTime
         End If
         If Label1.Text = "r" Then
             RandomNum.Show()
-            RandomNum.Label13.Visible = False
+            RandomNum.Label9.Visible = False
             RandomNum.Label11.Visible = False
             Me.Close()
 

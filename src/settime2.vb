@@ -21,15 +21,14 @@ Public Class settime2
             Me.Close()
 
         End If
-        ' Tables 1 and 2 and the random form take the seconds in Label13; the others use Label9.
         If Label1.Text = "1" Then
             One.Show()
-            One.Label13.Text = TextBox1.Text
+            One.Label9.Text = TextBox1.Text
             Me.Close()
         End If
         If Label1.Text = "2" Then
             Two.Show()
-            Two.Label13.Text = TextBox1.Text
+            Two.Label9.Text = TextBox1.Text
             Me.Close()
         End If
         If Label1.Text = "3" Then
@@ -79,7 +78,7 @@ Public Class settime2
         End If
         If Label1.Text = "r" Then
             RandomNum.Show()
-            RandomNum.Label13.Text = TextBox1.Text
+            RandomNum.Label9.Text = TextBox1.Text
             Me.Close()
         End If
         If Label1.Text = "p" Then

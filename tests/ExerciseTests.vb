@@ -57,7 +57,7 @@ Public Class ExerciseTests
             Application.DoEvents()
             Threading.Thread.Sleep(20)
         End While
-        Assert.Equal("0", one.Label13.Text)
+        Assert.Equal("0", one.Label9.Text)
         Assert.True(one.IsDisposed)
         Assert.True(Forms.Done.Visible)
         Assert.Equal("2", Forms.Done.Label4.Text)

@@ -54,7 +54,7 @@ Public Class MenuTests
         settime2.TextBox1.Text = "30"
         Click(settime2.Label2)
         Assert.True(Forms.One.Visible)
-        Assert.Equal("30", Forms.One.Label13.Text)
+        Assert.Equal("30", Forms.One.Label9.Text)
         Assert.Equal("30", Forms.Done.Label4.Text)
         Assert.True(settime2.IsDisposed)
     End Sub
